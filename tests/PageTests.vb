@@ -36,8 +36,9 @@ Public Class PageTests
         Dim page = Client.GetStringAsync("").Result
         Dim form = Regex.Matches(page, "name=""(__\w+)"" id=""\w+"" value=""([^""]*)""").ToDictionary(Function(m) m.Groups(1).Value, Function(m) m.Groups(2).Value)
         form("__EVENTTARGET") = "btnCancel"
+        Dim boxes = Regex.Matches(page, "name=""(RadGrid1\$\w+\$\w+)""")
         For Each row In rows
-            form(Regex.Matches(page, "name=""(RadGrid1\$\w+\$\w+)""")(row).Groups(1).Value) = "on"
+            form(boxes(row).Groups(1).Value) = "on"
         Next
         Return Client.PostAsync("", New FormUrlEncodedContent(form)).Result.Content.ReadAsStringAsync().Result
     End Function
